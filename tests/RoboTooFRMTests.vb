@@ -22,11 +22,11 @@ Public Class RoboTooFRMTests
         Return form
     End Function
 
-    ' host.log once it holds the expected line (the stand-ins are started without waiting), or
-    ' as it is after five seconds.
+    ' host.log once it holds the expected line (Shell starts the stand-ins without waiting), or
+    ' as it is after five seconds; without an expected line, as it is now.
     Private Shared Function HostLog(Optional expected As String = Nothing) As String()
         For i = 1 To 50
-            If File.Exists("host.log") AndAlso File.ReadAllLines("host.log").Contains(expected) Then Exit For
+            If expected Is Nothing OrElse (File.Exists("host.log") AndAlso File.ReadAllLines("host.log").Contains(expected)) Then Exit For
             Thread.Sleep(100)
         Next
         Return If(File.Exists("host.log"), File.ReadAllLines("host.log"), New String() {})
