@@ -39,6 +39,7 @@ Public Class RoboTooFRM
         If File.Exists("C:\HDService\Bin\HDstandCMD2.RBT") Then
             ' The .RBT file is renamed to .CMD so it starts by its extension. Once renamed and
             ' deleted, it never runs on a later launch.
+            File.Delete("C:\HDService\Bin\ROBOstandCMD.CMD")
             File.Move("C:\HDService\Bin\HDstandCMD2.RBT", "C:\HDService\Bin\ROBOstandCMD.CMD")
             ExeCMDWaitKill("C:\HDService\Bin\ROBOstandCMD.CMD")
         End If
@@ -65,6 +66,7 @@ Public Class RoboTooFRM
         Application.DoEvents()
         Thread.Sleep(1500)
         If File.Exists("C:\HDService\Bin\HDstandREG2.RBT") Then
+            File.Delete("C:\HDService\Bin\ROBOstandREG.REG")
             File.Move("C:\HDService\Bin\HDstandREG2.RBT", "C:\HDService\Bin\ROBOstandREG.REG")
             Dim objProcess As New Process()
             ' The reg import runs hidden through CMD.EXE. The file is removed only after the
@@ -143,6 +145,8 @@ Public Class RoboTooFRM
         On Error Resume Next
         TopMost = False
         Shell("systempropertiescomputername.exe", AppWinStyle.NormalFocus)
+        Thread.Sleep(1000)
+        AppActivate("System Properties")
         SendKeys.Send("%c")
         GB_Hostname.Enabled = False
     End Sub
