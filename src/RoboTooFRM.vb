@@ -51,8 +51,7 @@ Public Class RoboTooFRM
     Private Sub ExeCMDWaitKill(ByVal file2exe As String)
         On Error Resume Next
         Dim objProcess As New Process()
-        Dim objProcessStartInfo As New ProcessStartInfo(file2exe)
-        objProcess.StartInfo = objProcessStartInfo
+        objProcess.StartInfo = New ProcessStartInfo(file2exe)
         objProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
         objProcess.Start()
         objProcess.WaitForExit()
@@ -71,8 +70,7 @@ Public Class RoboTooFRM
             Dim objProcess As New Process()
             ' The reg import runs hidden through CMD.EXE. The file is removed only after the
             ' import finishes.
-            Dim objProcessStartInfo As New ProcessStartInfo("CMD.EXE", "/c reg import C:\HDService\Bin\ROBOstandREG.REG")
-            objProcess.StartInfo = objProcessStartInfo
+            objProcess.StartInfo = New ProcessStartInfo("CMD.EXE", "/c reg import C:\HDService\Bin\ROBOstandREG.REG")
             objProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
             objProcess.Start()
             objProcess.WaitForExit()
